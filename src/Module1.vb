@@ -14,6 +14,7 @@ Module Module1
         Dim Path1 As String
         Dim Path2 As String
         Dim SubFolders As Boolean
+        Dim ViewMode As String
     End Structure
 
 	Public ConfigPath As String = Application.StartupPath & "\Config.txt"
@@ -25,6 +26,7 @@ Module Module1
 		Config.Path1 = ""
         Config.Path2 = ""
         Config.SubFolders = True
+        Config.ViewMode = "Synchronize"
 
 		Try
 			If File.Exists(ConfigPath) = True Then
@@ -34,6 +36,7 @@ Module Module1
                 ' Must match SaveConfig's Write order; on a read error, this and later fields keep
                 ' their defaults.
                 Input(1, Config.SubFolders)
+                Input(1, Config.ViewMode)
 			End If
 		Catch ex As Exception
 		End Try
@@ -54,6 +57,7 @@ Module Module1
         Write(1, Config.Path1)
         Write(1, Config.Path2)
         Write(1, Config.SubFolders)
+        Write(1, Config.ViewMode)
         FileClose(1)
 
     End Sub
@@ -66,6 +70,14 @@ Module Module1
         VersionCheck()
         Application.EnableVisualStyles()
         Application.Run(frmMain)
+    End Sub
+
+    Sub VersionCheck()
+        ' The program is built for the .NET Framework 4; on an older runtime it says so and ends.
+        If Environment.Version.Major < 4 Then
+            MsgBox("File Synchronizer needs the .NET Framework 4 or later.", vbCritical, "File Synchronizer")
+            End
+        End If
     End Sub
 
 End Module

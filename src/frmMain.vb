@@ -21,7 +21,7 @@ Partial Public Class frmMain
         f.Show()
 
         'get settings from sav fiel and load them up
-        Call LoadSettings()
+        Call LoadConfig()
 
         'set app vie to whatever is in settings
         Call ChangeViewMode()
