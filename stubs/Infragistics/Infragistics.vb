@@ -209,10 +209,8 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class UltraGridBand
-        Public ReadOnly Property Key As String
         Public ReadOnly Property Columns As New ColumnsCollection
         Public Sub New(ByVal key As String, ByVal parentIndex As Integer)
-            Me.Key = key
         End Sub
     End Class
 
