@@ -53,6 +53,23 @@ Public Class ActionTests
     End Sub
 
     <Fact>
+    Public Sub SynchSelectedCopiesTheSelectedRowOfEachList()
+        Put(Folder1, "onlyA.txt", "a")
+        Put(Folder2, "onlyB.txt", "b")
+        Put(Folder2, "other.txt", "o")
+        Open()
+        Analyze()
+        SelectRow(Main.lst1, 0)
+        SelectRow(Main.lst2, 0)
+        Main.cmdSynchSel.PerformClick()
+        Assert.Equal({"onlyA.txt", "onlyB.txt"}, Files(Folder1))
+        Assert.Equal({"onlyA.txt", "onlyB.txt", "other.txt"}, Files(Folder2))
+        Assert.Empty(Names(Main.lst1))
+        Assert.Equal({"other.txt"}, Names(Main.lst2))
+        Assert.Equal("Selected: 0", Main.lblSelected2.Text)
+    End Sub
+
+    <Fact>
     Public Sub CloneFolder1LeavesFolder2WithExactlyFolder1sFiles()
         Put(Folder1, "a.txt", "new")
         Put(Folder1, "same.txt", "s")

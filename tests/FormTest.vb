@@ -69,7 +69,9 @@ Public MustInherit Class FormTest
 
     ' Selects a row as a click on it does.
     Protected Shared Sub SelectRow(ByVal grid As UltraGrid, ByVal index As Integer)
-        CType(grid, DataGridView).Rows(index).Selected = True
+        Dim view As DataGridView = grid
+        view.CurrentCell = view.Rows(index).Cells("Name")
+        view.Rows(index).Selected = True
     End Sub
 
     Protected Sub Pump(ByVal until As Func(Of Boolean))

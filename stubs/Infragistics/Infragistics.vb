@@ -1,7 +1,7 @@
 ' Stand-in for the Infragistics grid (UltraGrid) and label (UltraLabel), a commercial control suite
 ' that no registry serves. Only the types and members that frmMain uses: UltraGrid is a read-only
-' DataGridView bound to the DataSource, UltraLabel a Label. Appearance settings are kept as plain
-' values and not drawn.
+' DataGridView bound to the DataSource, which keeps selected the rows that a new DataSource still
+' shows, UltraLabel a Label. Appearance settings are kept as plain values and not drawn.
 
 Namespace Infragistics.Win
 
@@ -269,6 +269,8 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private updating As Integer
         Private binding As Boolean
+        ' The DataRows behind the rows selected by the user or the program, not by the grid itself.
+        Private chosen As New List(Of DataRow)
 
         Public ReadOnly Property DisplayLayout As New UltraGridLayout
 
@@ -313,9 +315,19 @@ Namespace Infragistics.Win.UltraWinGrid
                 binding = True
                 MyBase.DataSource = value
                 ClearSelection()
+                ' The chosen rows that the new data still shows stay selected.
+                For Each r As DataGridViewRow In MyBase.Rows
+                    Dim v = TryCast(r.DataBoundItem, DataRowView)
+                    If v IsNot Nothing AndAlso chosen.Contains(v.Row) Then r.Selected = True
+                Next
+                chosen = SelectedDataRows()
                 binding = False
             End Set
         End Property
+
+        Private Function SelectedDataRows() As List(Of DataRow)
+            Return SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.DataBoundItem).OfType(Of DataRowView)().Select(Function(v) v.Row).ToList()
+        End Function
 
         Public Sub DataBind()
             DataSource = MyBase.DataSource
@@ -336,7 +348,11 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)
             MyBase.OnSelectionChanged(e)
-            If Not binding Then RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
+            If binding Then Exit Sub
+            ' A row that the grid selects by itself, when the data changes between BeginUpdate and
+            ' EndUpdate, is not chosen.
+            If updating = 0 Then chosen = SelectedDataRows()
+            RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
         End Sub
 
     End Class
