@@ -681,8 +681,11 @@ TheEndIsHere:
             i = LB.Rows.Count - 1
         End If
 
-        'don't try if there is nothing in list
-        If i < 0 Then Exit Sub
+        'don't try if there is nothing in list, and clear an earlier cancel so a synch goes on
+        If i < 0 Then
+            Cancelled = False
+            Exit Sub
+        End If
 
         'figure out which direction copy needs to go
         If LB.Name = "lst1" Then
@@ -739,11 +742,18 @@ TheEndIsHere:
             ' The two names are built from the opposite folders and then passed in swapped order,
             ' so the copy runs from CopyFromFolder to CopyToFolder. Swap only one of them and the
             ' direction reverses.
-            Call CopyWithPath(DestFile, SourceFile)
-            FR.Exist1 = True
-            FR.Exist2 = True
-            FR.Date1 = FR.Date2
-            FR.Size1 = FR.Size2
+            ' A row whose copy failed keeps its flags, so it stays listed and is not counted as in synch.
+            If CopyWithPath(DestFile, SourceFile) Then
+                FR.Exist1 = True
+                FR.Exist2 = True
+                If LB.Name = "lst1" Then
+                    FR.Date2 = FR.Date1
+                    FR.Size2 = FR.Size1
+                Else
+                    FR.Date1 = FR.Date2
+                    FR.Size1 = FR.Size2
+                End If
+            End If
 
             Application.DoEvents()
             If Cancelled = True Then Exit Do
@@ -803,8 +813,12 @@ TheEndIsHere:
         Dim i As Integer
         Dim LastRow As Integer
 
-        ' An empty list does nothing, and no panel is shown.
-        If LB.Rows.Count < 1 Then Exit Sub
+        ' An empty list does nothing, and no panel is shown. The cancel flag of an earlier
+        ' operation is cleared, so it does not stop the copy that a clone runs next.
+        If LB.Rows.Count < 1 Then
+            Cancelled = False
+            Exit Sub
+        End If
 
         panelProgress.Visible = True
 
@@ -939,11 +953,11 @@ TheEndIsHere:
 
         Dim di As IO.DirectoryInfo
         di = fi.Directory
+        ' The two chosen folders themselves are kept, even when their last file is deleted.
+        If di.FullName & "\" = lblPath1.Text Or di.FullName & "\" = lblPath2.Text Then Exit Sub
         Try
             ' Delete without recursion throws on a folder that still has entries, and that error
             ' is ignored. So only an empty immediate parent is removed, never further ancestors.
-            ' If the deleted file was the last one in the chosen folder itself, that folder is
-            ' removed as well.
             di.Delete()
         Catch ex As System.Exception
 
@@ -951,8 +965,8 @@ TheEndIsHere:
 
     End Sub
 
-    Private Sub CopyWithPath(ByVal Source As String, ByVal Dest As String)
-        'Copies source to dest creating path as needed
+    Private Function CopyWithPath(ByVal Source As String, ByVal Dest As String) As Boolean
+        'Copies source to dest creating path as needed, and tells whether the copy was made
         'Dest = path & name
         'Source = path & name
 
@@ -973,9 +987,12 @@ TheEndIsHere:
                 'don't complain
             End Try
         End If
-        ' Each step ignores its own exception, so a failure on one file does not stop the rest of
-        ' the batch.
+        ' Each step catches its own exception, so a failure on one file does not stop the rest of
+        ' the batch. The source is opened before the old copy is deleted, so a locked or unreadable
+        ' source leaves the destination as it was.
         Try
+            Using New FileStream(Source, FileMode.Open, FileAccess.Read)
+            End Using
             File.Delete(Dest)
 
         Catch ex As Exception
@@ -986,9 +1003,10 @@ TheEndIsHere:
         Try
             File.Copy(Source, Dest, True)
         Catch ex As Exception
-
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub CheckIfAllSynched()
         Dim DV As DataView

@@ -70,6 +70,44 @@ Public Class ActionTests
     End Sub
 
     <Fact>
+    Public Sub SendRightLeavesTheOldCopyAndTheRowWhenTheSourceCannotBeRead()
+        Put(Folder1, "a.txt", "new")
+        Put(Folder2, "a.txt", "old", 100)
+        Open()
+        Analyze()
+        Using New FileStream(Path.Combine(Folder1, "a.txt"), FileMode.Open, FileAccess.Read, FileShare.None)
+            Main.cmdSendRight.PerformClick()
+        End Using
+        Assert.Equal("old", File.ReadAllText(Path.Combine(Folder2, "a.txt")))
+        Assert.Equal({"a.txt"}, Names(Main.lst1))
+        Assert.Empty(Dialogs)
+    End Sub
+
+    <Fact>
+    Public Sub ACancelledCopyStopsNeitherTheNextSynchNorTheNextClone()
+        Dim cancel As EventHandler = Sub() If Main.lbl2.Text <> "" Then Main.cmdCancelProgress.PerformClick()
+        Put(Folder2, "a.txt", "a")
+        Put(Folder2, "b.txt", "b")
+        Open()
+        Analyze()
+        AddHandler Main.lbl2.TextChanged, cancel
+        Main.cmdSendLeft.PerformClick()
+        RemoveHandler Main.lbl2.TextChanged, cancel
+        Assert.Equal({"b.txt"}, Files(Folder1))
+        Main.cmdSynch.PerformClick()
+        Assert.Equal({"a.txt", "b.txt"}, Files(Folder1))
+        Put(Folder2, "c.txt", "c")
+        Put(Folder2, "d.txt", "d")
+        Analyze()
+        AddHandler Main.lbl2.TextChanged, cancel
+        Main.cmdSendLeft.PerformClick()
+        RemoveHandler Main.lbl2.TextChanged, cancel
+        Main.vmCloneFolder2.PerformClick()
+        Main.cmdClone2.PerformClick()
+        Assert.Equal({"a.txt", "b.txt", "c.txt", "d.txt"}, Files(Folder1))
+    End Sub
+
+    <Fact>
     Public Sub CloneFolder1LeavesFolder2WithExactlyFolder1sFiles()
         Put(Folder1, "a.txt", "new")
         Put(Folder1, "same.txt", "s")
