@@ -375,8 +375,14 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             ' The count includes folders while i counts only files, so the value stays at or below
-            ' Maximum.
-            ProgressBar1.Maximum = d.GetFileSystemInfos.Length
+            ' Maximum. A folder that can't be read ends the analysis as a cancel does, with a message.
+            Try
+                ProgressBar1.Maximum = d.GetFileSystemInfos.Length
+            Catch ex As UnauthorizedAccessException
+                MsgBox(d.FullName & " can't be read, so the folders can't be compared.", vbCritical, "Oops")
+                Cancelled = True
+                GoTo TheEndIsHere
+            End Try
             i = 0
 
             For Each sf In d.GetFileSystemInfos
@@ -434,7 +440,13 @@ Partial Public Class frmMain
             ProgressBar1.Value = 0
             Application.DoEvents()
 
-            ProgressBar1.Maximum = d222.GetFileSystemInfos.Length
+            Try
+                ProgressBar1.Maximum = d222.GetFileSystemInfos.Length
+            Catch ex As UnauthorizedAccessException
+                MsgBox(d222.FullName & " can't be read, so the folders can't be compared.", vbCritical, "Oops")
+                Cancelled = True
+                GoTo TheEndIsHere
+            End Try
             i = 0
 
             For Each sf In d222.GetFileSystemInfos
@@ -788,8 +800,8 @@ TheEndIsHere:
                 SourceFile = lblPath1.Text & LB.Rows(RowIndex).Cells("Name").Text
                 FR = dtFiles.Rows.Find(LB.Rows(RowIndex).Cells("Name").Text)
             End If
-            ' The row is marked gone on this side before the disk delete, so the next refresh
-            ' drops it from this list.
+            ' The row is marked gone on this side before the disk delete and set from the disk after
+            ' it, so the next refresh drops it from this list once the file is gone.
             FR.Exist1 = False
         Else
             If SelectedRows Then
@@ -802,8 +814,9 @@ TheEndIsHere:
             FR.Exist2 = False
         End If
 
-        'delete desired file in dir
+        'delete desired file in dir; a file that could not be deleted keeps its row
         Call DeleteFileWithEmptyFolderRemove(SourceFile)
+        If LB.Name = "lst1" Then FR.Exist1 = File.Exists(SourceFile) Else FR.Exist2 = File.Exists(SourceFile)
 
     End Sub
 
@@ -945,7 +958,12 @@ TheEndIsHere:
 
     Private Sub DeleteFileWithEmptyFolderRemove(ByVal FP As String)
         'deletes the file at the full path, then tries to remove its folder if it is empty
-        My.Computer.FileSystem.DeleteFile(FP, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+        ' A file that cannot be deleted, or is already gone, is left with its folder.
+        Try
+            My.Computer.FileSystem.DeleteFile(FP, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+        Catch ex As Exception
+            Exit Sub
+        End Try
 
         ' Paths starting with "\" skip the empty-folder cleanup and only lose the file.
         If Mid(FP, 1, 1) = "\" Then Exit Sub

@@ -154,6 +154,10 @@ Public Class ActionTests
         Assert.Equal({"top.txt"}, Files(Folder1))
         Assert.False(Directory.Exists(Path.Combine(Folder1, "sub")))
         Assert.Equal({"top.txt"}, Names(Main.lst1))
+        File.Delete(Path.Combine(Folder1, "top.txt"))
+        SelectRow(Main.lst1, 0)
+        Main.cmdDeleteSelected1.PerformClick()
+        Assert.Empty(Names(Main.lst1))
     End Sub
 
     <Fact>
