@@ -335,7 +335,7 @@ Partial Public Class frmMain
         'reads all files in d1 and d2 and compares them
         Dim sf As FileSystemInfo
         Dim d As DirectoryInfo
-        Dim d222 As New IO.DirectoryInfo(d2)
+        Dim Dir2 As DirectoryInfo
         Dim i As Integer = 0
 
         lblMessage.Text = "Accessing Folder 1"
@@ -435,21 +435,21 @@ Partial Public Class frmMain
         Do
             'this reads folder 2
 
-            d222 = Folders2(1)
-            lbl2.Text = d222.FullName
+            Dir2 = Folders2(1)
+            lbl2.Text = Dir2.FullName
             ProgressBar1.Value = 0
             Application.DoEvents()
 
             Try
-                ProgressBar1.Maximum = d222.GetFileSystemInfos.Length
+                ProgressBar1.Maximum = Dir2.GetFileSystemInfos.Length
             Catch ex As UnauthorizedAccessException
-                MsgBox(d222.FullName & " can't be read, so the folders can't be compared.", vbCritical, "Oops")
+                MsgBox(Dir2.FullName & " can't be read, so the folders can't be compared.", vbCritical, "Oops")
                 Cancelled = True
                 GoTo TheEndIsHere
             End Try
             i = 0
 
-            For Each sf In d222.GetFileSystemInfos
+            For Each sf In Dir2.GetFileSystemInfos
                 If TypeOf sf Is DirectoryInfo And My.Settings.SubFolders = True Then
                     'A sub folder, check it in later
                     'make sure its not hidden though.
