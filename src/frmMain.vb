@@ -741,21 +741,18 @@ TheEndIsHere:
 
             'get each item and copy it to new location (with ovride)
             If SelectedRows Then
-                SourceFile = CopyToFolder & LB.Selected.Rows(i).Cells("Name").Text
-                DestFile = CopyFromFolder & LB.Selected.Rows(i).Cells("Name").Text
+                DestFile = CopyToFolder & LB.Selected.Rows(i).Cells("Name").Text
+                SourceFile = CopyFromFolder & LB.Selected.Rows(i).Cells("Name").Text
                 'also change the file existed date on the destination side
                 FR = dtFiles.Rows.Find(LB.Selected.Rows(i).Cells("Name").Text)
             Else
-                SourceFile = CopyToFolder & LB.Rows(i).Cells("Name").Text
-                DestFile = CopyFromFolder & LB.Rows(i).Cells("Name").Text
+                DestFile = CopyToFolder & LB.Rows(i).Cells("Name").Text
+                SourceFile = CopyFromFolder & LB.Rows(i).Cells("Name").Text
                 FR = dtFiles.Rows.Find(LB.Rows(i).Cells("Name").Text)
             End If
 
-            ' The two names are built from the opposite folders and then passed in swapped order,
-            ' so the copy runs from CopyFromFolder to CopyToFolder. Swap only one of them and the
-            ' direction reverses.
             ' A row whose copy failed keeps its flags, so it stays listed and is not counted as in synch.
-            If CopyWithPath(DestFile, SourceFile) Then
+            If CopyWithPath(SourceFile, DestFile) Then
                 FR.Exist1 = True
                 FR.Exist2 = True
                 If LB.Name = "lst1" Then
