@@ -405,7 +405,7 @@ Partial Public Class frmMain
                         ' stored path ending in "\" (see the folder pickers). The folder 2 side
                         ' gets placeholder values, 0 and Now, which the view filters never compare
                         ' because each comparison also requires both Exist flags.
-                        dtFiles.AddFilesRow(Mid(sf.FullName, d1.Length + 1), True, False, FileLen(sf.FullName), 0, CType(sf, System.IO.FileInfo).LastWriteTime, Now)
+                        dtFiles.AddFilesRow(Mid(sf.FullName, d1.Length + 1), True, False, FileLen(sf.FullName), 0, sf.LastWriteTime, Now)
                     End If
                     i += 1
                     'put out a little message, then wait for the message to go out and pay attention to the user
@@ -468,7 +468,7 @@ Partial Public Class frmMain
                             'it exists in listing so it has already been added to list in folder one, check to make sure date is same
                             'mark as existing in 2 now too
                             FR.Exist2 = True
-                            FR.Date2 = CType(sf, System.IO.FileInfo).LastWriteTime
+                            FR.Date2 = sf.LastWriteTime
                             FR.Size2 = FileLen(sf.FullName)
 
                             If FR.Date1 <> FR.Date2 Then
@@ -480,7 +480,7 @@ Partial Public Class frmMain
                         Else
                             ' A file found only in folder 2 gets 0 and Now as placeholders on the
                             ' folder 1 side.
-                            dtFiles.AddFilesRow(Mid(sf.FullName, d2.Length + 1), False, True, 0, FileLen(sf.FullName), Now, CType(sf, System.IO.FileInfo).LastWriteTime)
+                            dtFiles.AddFilesRow(Mid(sf.FullName, d2.Length + 1), False, True, 0, FileLen(sf.FullName), Now, sf.LastWriteTime)
                         End If
                     End If
                     i += 1
