@@ -475,7 +475,7 @@ Partial Public Class frmMain
                                 'there is a time difference, but what is time difference
                                 If FR.Date1 > FR.Date2 Then TS = FR.Date1.Subtract(FR.Date2) Else TS = FR.Date2.Subtract(FR.Date1)
                                 'if less than 3 sec difference, treat the dates as equal
-                                If (TS.Ticks / 10000000) < 3 Then FR.Date1 = FR.Date2
+                                If (TS.Ticks / TimeSpan.TicksPerSecond) < 3 Then FR.Date1 = FR.Date2
                             End If
                         Else
                             ' A file found only in folder 2 gets 0 and Now as placeholders on the
