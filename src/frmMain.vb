@@ -257,7 +257,7 @@ Partial Public Class frmMain
         lst2.Focus()
     End Sub
 
-    Private Sub btnSelectFolder1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectFolder1.Click
+    Private Sub cmdSelectFolder1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectFolder1.Click
         'select folder for the left side of the app
         FolderBrowserDialog1.ShowDialog()
         ' An empty path means nothing was chosen, and the current folder is kept.
@@ -273,7 +273,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnSelectFolder2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectFolder2.Click
+    Private Sub cmdSelectFolder2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectFolder2.Click
         'select folder for the right side of the app
         FolderBrowserDialog2.ShowDialog()
         If FolderBrowserDialog2.SelectedPath = "" Then Exit Sub
