@@ -60,14 +60,14 @@ Partial Class frmMain
         Me.tsCenter = New System.Windows.Forms.ToolStrip()
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel()
-        Me.ToolStripSplitButton2 = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.menuAnalyze = New System.Windows.Forms.ToolStripDropDownButton()
         Me.menuRootFolderOnly = New System.Windows.Forms.ToolStripMenuItem()
         Me.menuIncludeSubfolders = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
         Me.cmdAnalyze = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripLabel4 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripLabel()
+        Me.lblViewMode = New System.Windows.Forms.ToolStripLabel()
         Me.menuViewMode = New System.Windows.Forms.ToolStripDropDownButton()
         Me.vmSynchronize = New System.Windows.Forms.ToolStripMenuItem()
         Me.vmCloneFolder1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -358,7 +358,7 @@ Partial Class frmMain
         Me.tsCenter.AutoSize = False
         Me.tsCenter.Dock = System.Windows.Forms.DockStyle.None
         Me.tsCenter.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.tsCenter.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripLabel2, Me.ToolStripSplitButton2, Me.ToolStripLabel4, Me.ToolStripSeparator9, Me.ToolStripButton1, Me.menuViewMode, Me.ToolStripSeparator1, Me.ToolStripLabel5, Me.cmdClone1, Me.cmdClone2, Me.cmdSendLeft, Me.cmdSynch, Me.cmdSendRight, Me.cmdSendSelLeft, Me.cmdSynchSel, Me.cmdSendSelRight, Me.ToolStripSeparator7, Me.ToolStripLabel3, Me.lblTotalMatches, Me.ToolStripSeparator2, Me.cmdHelp, Me.cmdAbout})
+        Me.tsCenter.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.ToolStripLabel2, Me.menuAnalyze, Me.ToolStripLabel4, Me.ToolStripSeparator9, Me.lblViewMode, Me.menuViewMode, Me.ToolStripSeparator1, Me.ToolStripLabel5, Me.cmdClone1, Me.cmdClone2, Me.cmdSendLeft, Me.cmdSynch, Me.cmdSendRight, Me.cmdSendSelLeft, Me.cmdSynchSel, Me.cmdSendSelRight, Me.ToolStripSeparator7, Me.ToolStripLabel3, Me.lblTotalMatches, Me.ToolStripSeparator2, Me.cmdHelp, Me.cmdAbout})
         Me.tsCenter.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow
         Me.tsCenter.Location = New System.Drawing.Point(304, 0)
         Me.tsCenter.Name = "tsCenter"
@@ -378,17 +378,17 @@ Partial Class frmMain
         Me.ToolStripLabel2.Size = New System.Drawing.Size(99, 15)
         Me.ToolStripLabel2.Text = "."
         '
-        'ToolStripSplitButton2
+        'menuAnalyze
         '
-        Me.ToolStripSplitButton2.AutoToolTip = False
-        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menuRootFolderOnly, Me.menuIncludeSubfolders, Me.ToolStripSeparator10, Me.cmdAnalyze})
-        Me.ToolStripSplitButton2.Image = CType(resources.GetObject("ToolStripSplitButton2.Image"), System.Drawing.Image)
-        Me.ToolStripSplitButton2.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripSplitButton2.ImageTransparentColor = System.Drawing.Color.Black
-        Me.ToolStripSplitButton2.Name = "ToolStripSplitButton2"
-        Me.ToolStripSplitButton2.Size = New System.Drawing.Size(99, 35)
-        Me.ToolStripSplitButton2.Text = "Analyze"
-        Me.ToolStripSplitButton2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.menuAnalyze.AutoToolTip = False
+        Me.menuAnalyze.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menuRootFolderOnly, Me.menuIncludeSubfolders, Me.ToolStripSeparator10, Me.cmdAnalyze})
+        Me.menuAnalyze.Image = CType(resources.GetObject("menuAnalyze.Image"), System.Drawing.Image)
+        Me.menuAnalyze.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.menuAnalyze.ImageTransparentColor = System.Drawing.Color.Black
+        Me.menuAnalyze.Name = "menuAnalyze"
+        Me.menuAnalyze.Size = New System.Drawing.Size(99, 35)
+        Me.menuAnalyze.Text = "Analyze"
+        Me.menuAnalyze.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
         'menuRootFolderOnly
         '
@@ -435,17 +435,17 @@ Partial Class frmMain
         Me.ToolStripSeparator9.Name = "ToolStripSeparator9"
         Me.ToolStripSeparator9.Size = New System.Drawing.Size(99, 6)
         '
-        'ToolStripButton1
+        'lblViewMode
         '
-        Me.ToolStripButton1.BackColor = System.Drawing.SystemColors.Control
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.ToolStripButton1.ForeColor = System.Drawing.Color.DarkGray
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(99, 13)
-        Me.ToolStripButton1.Text = "View/Mode"
+        Me.lblViewMode.BackColor = System.Drawing.SystemColors.Control
+        Me.lblViewMode.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.lblViewMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.lblViewMode.ForeColor = System.Drawing.Color.DarkGray
+        Me.lblViewMode.Image = CType(resources.GetObject("lblViewMode.Image"), System.Drawing.Image)
+        Me.lblViewMode.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.lblViewMode.Name = "lblViewMode"
+        Me.lblViewMode.Size = New System.Drawing.Size(99, 13)
+        Me.lblViewMode.Text = "View/Mode"
         '
         'menuViewMode
         '
@@ -977,13 +977,13 @@ Partial Class frmMain
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents cmdSelectFolder1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripSplitButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents menuAnalyze As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents menuRootFolderOnly As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menuIncludeSubfolders As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents cmdAnalyze As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lblViewMode As System.Windows.Forms.ToolStripLabel
     Friend WithEvents lblSelected2 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents lblSelected1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents cmdDeleteSelected2 As System.Windows.Forms.ToolStripButton
